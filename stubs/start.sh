@@ -7,7 +7,7 @@ cd "$(dirname "$0")/.."
 dotnet build src/Tts.vbproj -nologo -v q
 dotnet build stubs/AiPlatServer/AiPlatServer.vbproj -nologo -v q
 mono stubs/AiPlatServer/bin/Debug/net48/AiPlatServer.exe 18650 1000 local-key &
-trap 'kill $!' EXIT
+trap 'kill $! 2>/dev/null' EXIT
 config=src/bin/Debug/net48/Tts.exe.config
 sed -i -E -e 's#(key="Tts.app_id" value=")[^"]*#\11000#' -e 's#(key="Tts.app_key" value=")[^"]*#\1local-key#' \
   -e 's#(key="AiPlat.TTS.url" value=")[^"]*#\1http://127.0.0.1:18650/fcgi-bin/aai/aai_tts#' "$config"
