@@ -16,29 +16,24 @@ Namespace XtraEditors.Controls
     End Enum
 
     Public Enum PictureSizeMode
-        Clip = PictureBoxSizeMode.Normal
         Zoom = PictureBoxSizeMode.Zoom
     End Enum
 
+    ''' <summary>A button of an editor: the stand-in's editors draw their own (a combo's drop-down arrow), none more.</summary>
     Public Class EditorButton
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
         End Sub
-
-        Public ReadOnly Property Kind As ButtonPredefines
     End Class
 
-    ''' <summary>An item of an ImageComboBoxEdit: the list shows its description.</summary>
+    ''' <summary>An item of an ImageComboBoxEdit: the list shows its description (MainForm's items have no image).</summary>
     Public Class ImageComboBoxItem
         Public Sub New(description As String, value As Object, imageIndex As Integer)
             Me.Description = description
             Me.Value = value
-            Me.ImageIndex = imageIndex
         End Sub
 
         Public ReadOnly Property Description As String
         Public ReadOnly Property Value As Object
-        Public ReadOnly Property ImageIndex As Integer
 
         Public Overrides Function ToString() As String
             Return Description
