@@ -34,10 +34,10 @@ Partial Class MainForm
         Dim TrackBarLabel13 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.DoRegisterUserBtn = New DevExpress.XtraEditors.SimpleButton()
-        Me.StepGroup2 = New DevExpress.XtraEditors.GroupControl()
+        Me.StepGroup1 = New DevExpress.XtraEditors.GroupControl()
         Me.TextBox = New DevExpress.XtraEditors.MemoEdit()
         Me.speakerLbl = New DevExpress.XtraEditors.LabelControl()
-        Me.StepGroup3 = New DevExpress.XtraEditors.GroupControl()
+        Me.StepGroup2 = New DevExpress.XtraEditors.GroupControl()
         Me.apcBox = New DevExpress.XtraEditors.TrackBarControl()
         Me.ahtBox = New DevExpress.XtraEditors.TrackBarControl()
         Me.speedBox = New DevExpress.XtraEditors.TrackBarControl()
@@ -47,19 +47,19 @@ Partial Class MainForm
         Me.speedLbl = New DevExpress.XtraEditors.LabelControl()
         Me.volumeLbl = New DevExpress.XtraEditors.LabelControl()
         Me.formatLbl = New DevExpress.XtraEditors.LabelControl()
-        Me.StepGroup4 = New DevExpress.XtraEditors.GroupControl()
+        Me.StepGroup3 = New DevExpress.XtraEditors.GroupControl()
         Me.DoWorkToAudioBtn = New DevExpress.XtraEditors.SimpleButton()
         Me.audioFileNameLbl = New DevExpress.XtraEditors.LabelControl()
         Me.audioFileNameBox = New DevExpress.XtraEditors.ButtonEdit()
         Me.speakerBox = New DevExpress.XtraEditors.ImageComboBoxEdit()
         Me.formatBox = New DevExpress.XtraEditors.ImageComboBoxEdit()
         Me.DoPlayBtn = New DevExpress.XtraEditors.PictureEdit()
-        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.StepGroup4 = New DevExpress.XtraEditors.GroupControl()
+        CType(Me.StepGroup1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StepGroup1.SuspendLayout()
+        CType(Me.TextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StepGroup2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.StepGroup2.SuspendLayout()
-        CType(Me.TextBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StepGroup3, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.StepGroup3.SuspendLayout()
         CType(Me.apcBox, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.apcBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ahtBox, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -68,14 +68,14 @@ Partial Class MainForm
         CType(Me.speedBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.volumeBox, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.volumeBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.StepGroup4, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.StepGroup4.SuspendLayout()
+        CType(Me.StepGroup3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StepGroup3.SuspendLayout()
         CType(Me.audioFileNameBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.speakerBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.formatBox.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DoPlayBtn.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupControl1.SuspendLayout()
+        CType(Me.StepGroup4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StepGroup4.SuspendLayout()
         Me.SuspendLayout()
         '
         'DoRegisterUserBtn
@@ -88,15 +88,15 @@ Partial Class MainForm
         Me.DoRegisterUserBtn.Text = "点击申请账号"
         Me.DoRegisterUserBtn.ToolTip = "登录后，创建应用，并添加能力（语音合成）" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "将得到的App_Id和App_Key输入对应框内"
         '
-        'StepGroup2
+        'StepGroup1
         '
-        Me.StepGroup2.Controls.Add(Me.TextBox)
-        Me.StepGroup2.Location = New System.Drawing.Point(12, 12)
-        Me.StepGroup2.Name = "StepGroup2"
-        Me.StepGroup2.Padding = New System.Windows.Forms.Padding(5)
-        Me.StepGroup2.Size = New System.Drawing.Size(377, 526)
-        Me.StepGroup2.TabIndex = 1
-        Me.StepGroup2.Text = "Step1：输入要合成的文本"
+        Me.StepGroup1.Controls.Add(Me.TextBox)
+        Me.StepGroup1.Location = New System.Drawing.Point(12, 12)
+        Me.StepGroup1.Name = "StepGroup1"
+        Me.StepGroup1.Padding = New System.Windows.Forms.Padding(5)
+        Me.StepGroup1.Size = New System.Drawing.Size(377, 526)
+        Me.StepGroup1.TabIndex = 1
+        Me.StepGroup1.Text = "Step1：输入要合成的文本"
         '
         'TextBox
         '
@@ -118,22 +118,22 @@ Partial Class MainForm
         Me.speakerLbl.TabIndex = 0
         Me.speakerLbl.Text = "语音发音人："
         '
-        'StepGroup3
+        'StepGroup2
         '
-        Me.StepGroup3.Controls.Add(Me.apcBox)
-        Me.StepGroup3.Controls.Add(Me.ahtBox)
-        Me.StepGroup3.Controls.Add(Me.speedBox)
-        Me.StepGroup3.Controls.Add(Me.volumeBox)
-        Me.StepGroup3.Controls.Add(Me.apcLbl)
-        Me.StepGroup3.Controls.Add(Me.ahtLbl)
-        Me.StepGroup3.Controls.Add(Me.speedLbl)
-        Me.StepGroup3.Controls.Add(Me.volumeLbl)
-        Me.StepGroup3.Location = New System.Drawing.Point(395, 12)
-        Me.StepGroup3.Name = "StepGroup3"
-        Me.StepGroup3.Padding = New System.Windows.Forms.Padding(5)
-        Me.StepGroup3.Size = New System.Drawing.Size(377, 526)
-        Me.StepGroup3.TabIndex = 2
-        Me.StepGroup3.Text = "Step2：合成细节调整"
+        Me.StepGroup2.Controls.Add(Me.apcBox)
+        Me.StepGroup2.Controls.Add(Me.ahtBox)
+        Me.StepGroup2.Controls.Add(Me.speedBox)
+        Me.StepGroup2.Controls.Add(Me.volumeBox)
+        Me.StepGroup2.Controls.Add(Me.apcLbl)
+        Me.StepGroup2.Controls.Add(Me.ahtLbl)
+        Me.StepGroup2.Controls.Add(Me.speedLbl)
+        Me.StepGroup2.Controls.Add(Me.volumeLbl)
+        Me.StepGroup2.Location = New System.Drawing.Point(395, 12)
+        Me.StepGroup2.Name = "StepGroup2"
+        Me.StepGroup2.Padding = New System.Windows.Forms.Padding(5)
+        Me.StepGroup2.Size = New System.Drawing.Size(377, 526)
+        Me.StepGroup2.TabIndex = 2
+        Me.StepGroup2.Text = "Step2：合成细节调整"
         '
         'apcBox
         '
@@ -282,22 +282,22 @@ Partial Class MainForm
         Me.formatLbl.TabIndex = 2
         Me.formatLbl.Text = "合成语音格式："
         '
-        'StepGroup4
+        'StepGroup3
         '
-        Me.StepGroup4.Controls.Add(Me.DoRegisterUserBtn)
-        Me.StepGroup4.Controls.Add(Me.DoWorkToAudioBtn)
-        Me.StepGroup4.Controls.Add(Me.audioFileNameLbl)
-        Me.StepGroup4.Controls.Add(Me.formatLbl)
-        Me.StepGroup4.Controls.Add(Me.audioFileNameBox)
-        Me.StepGroup4.Controls.Add(Me.speakerLbl)
-        Me.StepGroup4.Controls.Add(Me.speakerBox)
-        Me.StepGroup4.Controls.Add(Me.formatBox)
-        Me.StepGroup4.Location = New System.Drawing.Point(778, 12)
-        Me.StepGroup4.Name = "StepGroup4"
-        Me.StepGroup4.Padding = New System.Windows.Forms.Padding(10)
-        Me.StepGroup4.Size = New System.Drawing.Size(369, 173)
-        Me.StepGroup4.TabIndex = 3
-        Me.StepGroup4.Text = "Step3：合成"
+        Me.StepGroup3.Controls.Add(Me.DoRegisterUserBtn)
+        Me.StepGroup3.Controls.Add(Me.DoWorkToAudioBtn)
+        Me.StepGroup3.Controls.Add(Me.audioFileNameLbl)
+        Me.StepGroup3.Controls.Add(Me.formatLbl)
+        Me.StepGroup3.Controls.Add(Me.audioFileNameBox)
+        Me.StepGroup3.Controls.Add(Me.speakerLbl)
+        Me.StepGroup3.Controls.Add(Me.speakerBox)
+        Me.StepGroup3.Controls.Add(Me.formatBox)
+        Me.StepGroup3.Location = New System.Drawing.Point(778, 12)
+        Me.StepGroup3.Name = "StepGroup3"
+        Me.StepGroup3.Padding = New System.Windows.Forms.Padding(10)
+        Me.StepGroup3.Size = New System.Drawing.Size(369, 173)
+        Me.StepGroup3.TabIndex = 3
+        Me.StepGroup3.Text = "Step3：合成"
         '
         'DoWorkToAudioBtn
         '
@@ -406,25 +406,25 @@ Partial Class MainForm
         Me.DoPlayBtn.TabIndex = 4
         Me.DoPlayBtn.ToolTip = "左键单击：播放合成的语音" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "右键单击：停止播放"
         '
-        'GroupControl1
+        'StepGroup4
         '
-        Me.GroupControl1.Controls.Add(Me.DoPlayBtn)
-        Me.GroupControl1.Location = New System.Drawing.Point(779, 191)
-        Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Padding = New System.Windows.Forms.Padding(10)
-        Me.GroupControl1.Size = New System.Drawing.Size(368, 150)
-        Me.GroupControl1.TabIndex = 3
-        Me.GroupControl1.Text = "Step4：预览合成"
+        Me.StepGroup4.Controls.Add(Me.DoPlayBtn)
+        Me.StepGroup4.Location = New System.Drawing.Point(779, 191)
+        Me.StepGroup4.Name = "StepGroup4"
+        Me.StepGroup4.Padding = New System.Windows.Forms.Padding(10)
+        Me.StepGroup4.Size = New System.Drawing.Size(368, 150)
+        Me.StepGroup4.TabIndex = 3
+        Me.StepGroup4.Text = "Step4：预览合成"
         '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1159, 550)
-        Me.Controls.Add(Me.StepGroup3)
         Me.Controls.Add(Me.StepGroup2)
-        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.StepGroup1)
         Me.Controls.Add(Me.StepGroup4)
+        Me.Controls.Add(Me.StepGroup3)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -433,12 +433,12 @@ Partial Class MainForm
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "语音合成"
+        CType(Me.StepGroup1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StepGroup1.ResumeLayout(False)
+        CType(Me.TextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StepGroup2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StepGroup2.ResumeLayout(False)
-        CType(Me.TextBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StepGroup3, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.StepGroup3.ResumeLayout(False)
-        Me.StepGroup3.PerformLayout()
+        Me.StepGroup2.PerformLayout()
         CType(Me.apcBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.apcBox, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ahtBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -447,22 +447,22 @@ Partial Class MainForm
         CType(Me.speedBox, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.volumeBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.volumeBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.StepGroup4, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.StepGroup4.ResumeLayout(False)
-        Me.StepGroup4.PerformLayout()
+        CType(Me.StepGroup3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StepGroup3.ResumeLayout(False)
+        Me.StepGroup3.PerformLayout()
         CType(Me.audioFileNameBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.speakerBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.formatBox.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DoPlayBtn.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupControl1.ResumeLayout(False)
+        CType(Me.StepGroup4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StepGroup4.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents StepGroup2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StepGroup1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents TextBox As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents speakerLbl As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents StepGroup3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StepGroup2 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents apcBox As DevExpress.XtraEditors.TrackBarControl
     Friend WithEvents formatLbl As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ahtBox As DevExpress.XtraEditors.TrackBarControl
@@ -472,7 +472,7 @@ Partial Class MainForm
     Friend WithEvents ahtLbl As DevExpress.XtraEditors.LabelControl
     Friend WithEvents speedLbl As DevExpress.XtraEditors.LabelControl
     Friend WithEvents volumeLbl As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents StepGroup4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StepGroup3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents audioFileNameLbl As DevExpress.XtraEditors.LabelControl
     Friend WithEvents audioFileNameBox As DevExpress.XtraEditors.ButtonEdit
     Friend WithEvents DoRegisterUserBtn As DevExpress.XtraEditors.SimpleButton
@@ -480,6 +480,6 @@ Partial Class MainForm
     Friend WithEvents DoPlayBtn As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents speakerBox As DevExpress.XtraEditors.ImageComboBoxEdit
     Friend WithEvents formatBox As DevExpress.XtraEditors.ImageComboBoxEdit
-    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StepGroup4 As DevExpress.XtraEditors.GroupControl
 
 End Class
