@@ -47,8 +47,6 @@ Public Class MainForm
             Exit Sub
         End If
 
-        Dim isOk As Boolean = False
-
         ' Replaced before the call, so the preview uses these settings even when synthesis fails.
         ttsData = New MD_TTS
 
@@ -61,9 +59,8 @@ Public Class MainForm
         ttsData.aht = ahtBox.Value
         ttsData.apc = apcBox.Value
         ttsData.audioFileName = audioFileNameBox.Text
-        isOk = IM_TTS.TextToAudioFile(ttsData, Ai.app_id, Ai.app_key)
 
-        If isOk Then
+        If IM_TTS.TextToAudioFile(ttsData, Ai.app_id, Ai.app_key) Then
             Log.IM_Log.Showlog("合成成功！", Log.MsgType.信息)
         Else
             Log.IM_Log.Showlog("合成失败！", Log.MsgType.信息)
