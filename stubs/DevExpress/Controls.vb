@@ -7,7 +7,6 @@ Namespace XtraEditors.Controls
     End Enum
 
     Public Enum BorderStyles
-        [Default]
         NoBorder
     End Enum
 
@@ -45,7 +44,6 @@ End Namespace
 Namespace Utils
 
     Public Enum HorzAlignment
-        [Default]
         Center
     End Enum
 
